@@ -13,7 +13,6 @@ Public Class SharePointSite
     Private ReadOnly listener As New HttpListener()
     Private ReadOnly lists As New List(Of SiteList)()
     Private ReadOnly checkedOut As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
-    Private siteUrl As String
 
     Public Sub New(prefix As String)
         listener.Prefixes.Add(prefix)
@@ -33,7 +32,8 @@ Public Class SharePointSite
         While listener.IsListening
             Try
                 Answer(listener.GetContext())
-            Catch ex As Exception When Not listener.IsListening
+            Catch ex As Exception
+                ' The listener was stopped, or the caller went away before the answer was written.
             End Try
         End While
     End Sub
@@ -53,8 +53,7 @@ Public Class SharePointSite
             Dim op = request.Name.LocalName
             Dim result As Object
             SyncLock lists
-                siteUrl = url.Substring(0, url.LastIndexOf("_vti_bin/", StringComparison.OrdinalIgnoreCase))
-                result = Carry(op, request)
+                result = Carry(op, request, url.Substring(0, url.LastIndexOf("_vti_bin/", StringComparison.OrdinalIgnoreCase)))
             End SyncLock
             content = New XElement(Soap + (op & "Response"))
             If result IsNot Nothing Then content.Add(New XElement(Soap + (op & "Result"), result))
@@ -104,8 +103,8 @@ Public Class SharePointSite
     End Function
 
     ' Carries out one operation and gives its result: an XElement, a String, a Boolean, or Nothing
-    ' for an operation that answers none.
-    Private Function Carry(op As String, request As XElement) As Object
+    ' for an operation that answers none. siteUrl is the site's address, up to _vti_bin/.
+    Private Function Carry(op As String, request As XElement, siteUrl As String) As Object
         Select Case op
             Case "GetListCollection"
                 Return New XElement("Lists", lists.Select(Function(l) New XElement("List", l.Info.Attributes(), New XAttribute("ItemCount", l.Items.Count))))
@@ -141,11 +140,13 @@ Public Class SharePointSite
                                   Text(request, "rowLimit"), Xml(request, "queryOptions"), list.Items, Nothing)
             Case "GetListItemChanges"
                 Dim since = DateTime.Parse(Text(request, "since"), CultureInfo.InvariantCulture, DateTimeStyles.AdjustToUniversal Or DateTimeStyles.AssumeUniversal)
+                Dim changed = list.Items.Where(Function(i) i.Modified >= since)
                 Return list.Query(Nothing, Nothing, Xml(request, "viewFields"), Nothing, Nothing,
-                                  list.Items.Where(Function(i) i.Modified >= since), Nothing)
+                                  SiteList.Matching(changed, Xml(request, "contains"), Function(value, part) value.Contains(part)), Nothing)
             Case "GetListItemChangesSinceToken"
                 Return list.ChangesSince(Text(request, "changeToken"), Text(request, "viewName"), Xml(request, "query"),
-                                         Xml(request, "viewFields"), Text(request, "rowLimit"), Xml(request, "queryOptions"))
+                                         Xml(request, "viewFields"), Text(request, "rowLimit"), Xml(request, "queryOptions"),
+                                         Xml(request, "contains"))
             Case "UpdateListItems"
                 Return list.UpdateItems(Xml(request, "updates"))
             Case "AddDiscussionBoardItem"

@@ -147,11 +147,7 @@ Friend Class SiteList
         Dim view = FindView(viewName)
         If viewFields Is Nothing OrElse Not viewFields.Elements("FieldRef").Any() Then viewFields = view.Element("ViewFields")
         Dim names = viewFields.Elements("FieldRef").Select(Function(f) f.Attribute("Name").Value).ToList()
-        Dim eq = where?.Element("Where")?.Element("Eq")
-        If eq IsNot Nothing Then
-            Dim name = eq.Element("FieldRef").Attribute("Name").Value
-            candidates = candidates.Where(Function(i) i.Values.ContainsKey(name) AndAlso i.Values(name) = eq.Element("Value").Value)
-        End If
+        candidates = Matching(candidates, where?.Element("Where")?.Element("Eq"), Function(value, wanted) value = wanted)
         Dim position = queryOptions?.Element("Paging")?.Attribute("ListItemCollectionPositionNext")?.Value
         If position IsNot Nothing Then
             Dim after = CInt(position.Substring(position.IndexOf("p_ID=") + 5))
@@ -164,15 +160,24 @@ Friend Class SiteList
         Return New XElement("listitems", New XAttribute(XNamespace.Xmlns + "rs", Rs), New XAttribute(XNamespace.Xmlns + "z", Z), changes, data)
     End Function
 
+    ' The items whose field, that <Eq> or <Contains> names by a FieldRef, holds a value that fits its
+    ' <Value>; all of them where the condition is Nothing.
+    Public Shared Function Matching(candidates As IEnumerable(Of ListItem), condition As XElement,
+                                    fits As Func(Of String, String, Boolean)) As IEnumerable(Of ListItem)
+        If condition Is Nothing Then Return candidates
+        Dim name = condition.Element("FieldRef").Attribute("Name").Value
+        Return candidates.Where(Function(i) i.Values.ContainsKey(name) AndAlso fits(i.Values(name), condition.Element("Value").Value))
+    End Function
+
     ' With no token, all items; with one, the items changed since and the items deleted since.
     Public Function ChangesSince(token As String, viewName As String, where As XElement, viewFields As XElement,
-                                 rowLimit As String, queryOptions As XElement) As XElement
+                                 rowLimit As String, queryOptions As XElement, contains As XElement) As XElement
         Dim since = If(String.IsNullOrEmpty(token), Changes.Elements(), Changes.Elements().Skip(CInt(token)))
         Dim changedIds = since.Select(Function(c) CInt(c.Value)).ToList()
         Dim answer = New XElement("Changes", New XAttribute("LastChangeToken", Changes.Elements().Count()))
         If Not String.IsNullOrEmpty(token) Then answer.Add(since.Where(Function(c) c.Attribute("ChangeType").Value = "Delete"))
         Dim changed = If(String.IsNullOrEmpty(token), Items, Items.Where(Function(i) changedIds.Contains(i.ID)))
-        Return Query(viewName, where, viewFields, rowLimit, queryOptions, changed, answer)
+        Return Query(viewName, where, viewFields, rowLimit, queryOptions, Matching(changed, contains, Function(value, part) value.Contains(part)), answer)
     End Function
 
     Private Shared Function Row(item As ListItem, names As IEnumerable(Of String)) As XElement
