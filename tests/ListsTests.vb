@@ -3,18 +3,20 @@ Public Class ListsTests
 
     <Fact>
     Public Sub ListCatalogAndSchemaShowTheListsMade()
-        Dim first = Site.NewList(), second = Site.NewList()
+        Dim first = "List " & Guid.NewGuid().ToString("N"), second = Site.NewList()
+        client.AddList(first, "Team tasks", 107)
+        Site.Views().AddView(second, "Late", Nothing, Nothing, Nothing, "HTML", False)
 
         Dim titles = client.GetListCollection().Elements("List").Select(Function(l) l.Attribute("Title").Value)
         Dim schema = client.GetList(first)
-        Dim listAndView = client.GetListAndView(second, "")
+        Dim listAndView = client.GetListAndView(second, "Late")
 
         Assert.Contains(first, titles)
         Assert.Contains(second, titles)
-        Assert.Equal(first, schema.Attribute("Title").Value)
+        Assert.Equal({first, "Team tasks", "107"}, {"Title", "Description", "ServerTemplate"}.Select(Function(a) schema.Attribute(a).Value))
         Assert.Contains("Title", schema.Element("Fields").Elements("Field").Select(Function(f) f.Attribute("Name").Value))
         Assert.Equal(second, listAndView.Element("List").Attribute("Title").Value)
-        Assert.Equal("All Items", listAndView.Element("View").Attribute("DisplayName").Value)
+        Assert.Equal("Late", listAndView.Element("View").Attribute("DisplayName").Value)
     End Sub
 
     <Fact>
@@ -24,8 +26,9 @@ Public Class ListsTests
         Dim made = client.AddListFromFeature(title, "Orders", feature, 104)
         Dim results = client.UpdateList(title, <List Description="Paid orders"/>,
                                         <Fields><Method ID="1"><Field Name="Amount" Type="Number"/></Method></Fields>,
-                                        Nothing, Nothing, made.Attribute("Version").Value)
-        Dim fields = client.GetList(title).Element("Fields").Elements("Field").Select(Function(f) f.Attribute("Name").Value)
+                                        <Fields><Method ID="2"><Field Name="Title" DisplayName="Order"/></Method></Fields>,
+                                        <Fields><Method ID="3"><Field Name="Modified"/></Method></Fields>, made.Attribute("Version").Value)
+        Dim fields = client.GetList(title).Element("Fields").Elements("Field").Select(Function(f) f.Attribute("Name").Value & "=" & f.Attribute("DisplayName")?.Value)
         client.DeleteList(title)
 
         Assert.Equal("Orders", made.Attribute("Description").Value)
@@ -33,7 +36,7 @@ Public Class ListsTests
         Assert.Equal(feature, Guid.Parse(made.Attribute("FeatureId").Value))
         Assert.Equal("Amount", results.Element("NewFields").Element("Method").Element("Field").Attribute("Name").Value)
         Assert.Equal("Paid orders", results.Element("ListProperties").Attribute("Description").Value)
-        Assert.Contains("Amount", fields)
+        Assert.Equal({"ID=ID", "Title=Order", "Amount="}, fields)
         Assert.DoesNotContain(title, client.GetListCollection().Elements("List").Select(Function(l) l.Attribute("Title").Value))
     End Sub
 
@@ -57,38 +60,48 @@ Public Class ListsTests
     <Fact>
     Public Sub ItemsAreReadByQueryFieldsAndPages()
         Dim list = Site.NewList()
-        Site.AddItems(list, "x", "y", "x", "x")
+        Site.AddItems(list, "x", "y", "x", "x", "x")
+        Site.Views().AddView(list, "First", <ViewFields><FieldRef Name="Modified"/></ViewFields>, Nothing, <RowLimit>1</RowLimit>, "HTML", False)
         Dim query = <Query><Where><Eq><FieldRef Name="Title"/><Value Type="Text">x</Value></Eq></Where></Query>
-        Dim fields = <ViewFields><FieldRef Name="Modified"/></ViewFields>
 
-        Dim first = client.GetListItems(list, "", query, fields, "2", Nothing, Nothing)
+        Dim first = client.GetListItems(list, "First", query, Nothing, Nothing, Nothing, Nothing)
         Dim position = first.Elements().Single().Attribute("ListItemCollectionPositionNext").Value
-        Dim second = client.GetListItems(list, "", query, fields, "2", <QueryOptions><Paging ListItemCollectionPositionNext=<%= position %>/></QueryOptions>, Nothing)
+        Dim rest = client.GetListItems(list, "First", query, <ViewFields><FieldRef Name="Title"/></ViewFields>, "5",
+                                       <QueryOptions><Paging ListItemCollectionPositionNext=<%= position %>/></QueryOptions>, Nothing)
 
-        Assert.Equal({"1", "3"}, first.Descendants(Site.Row).Select(Function(r) r.Attribute("ows_ID").Value))
-        Assert.All(first.Descendants(Site.Row), Sub(r) Assert.NotNull(r.Attribute("ows_Modified")))
-        Assert.All(first.Descendants(Site.Row), Sub(r) Assert.Null(r.Attribute("ows_Title")))
-        Assert.Equal({"4="}, Site.Rows(second, "Title"))
-        Assert.Null(second.Elements().Single().Attribute("ListItemCollectionPositionNext"))
+        Assert.Equal({"1="}, Site.Rows(first, "Title"))
+        Assert.NotNull(first.Descendants(Site.Row).Single().Attribute("ows_Modified"))
+        Assert.Equal({"3=x", "4=x", "5=x"}, Site.Rows(rest, "Title"))
+        Assert.Null(rest.Elements().Single().Attribute("ListItemCollectionPositionNext"))
     End Sub
 
     <Fact>
     Public Sub ChangesAreReadSinceADateAndSinceAToken()
         Dim list = Site.NewList()
-        Site.AddItems(list, "A", "B")
+        Site.AddItems(list, "A", "B", "B", "B", "B")
+        Site.Views().AddView(list, "First", <ViewFields><FieldRef Name="Modified"/></ViewFields>, Nothing, <RowLimit>1</RowLimit>, "HTML", False)
         Dim since = DateTime.UtcNow.ToString("o")
-        client.UpdateListItems(list, <Batch><Method ID="1" Cmd="Update"><Field Name="ID">1</Field><Field Name="Title">A2</Field></Method></Batch>)
+        Site.Update(list, "1", "A2", "2", "B2")
+        Dim query = <Query><Where><Eq><FieldRef Name="Title"/><Value Type="Text">B</Value></Eq></Where></Query>
+        Dim containsC = <Contains><FieldRef Name="Title"/><Value>C</Value></Contains>
 
-        Dim changed = client.GetListItemChanges(list, <ViewFields><FieldRef Name="Title"/></ViewFields>, since, Nothing)
-        Dim all = client.GetListItemChangesSinceToken(list, "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
-        client.UpdateListItems(list, <Batch><Method ID="1" Cmd="Delete"><Field Name="ID">2</Field></Method></Batch>)
-        Dim token = all.Element("Changes").Attribute("LastChangeToken").Value
-        Dim sinceToken = client.GetListItemChangesSinceToken(list, "", Nothing, Nothing, Nothing, Nothing, token, Nothing)
+        Dim changed = client.GetListItemChanges(list, <ViewFields><FieldRef Name="Title"/><FieldRef Name="Modified"/></ViewFields>, since,
+                                                <Contains><FieldRef Name="Title"/><Value>A</Value></Contains>)
+        Dim first = client.GetListItemChangesSinceToken(list, "First", query, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Dim rest = client.GetListItemChangesSinceToken(list, "First", query, <ViewFields><FieldRef Name="Title"/></ViewFields>, "5",
+            <QueryOptions><Paging ListItemCollectionPositionNext=<%= first.Element(Site.Rs + "data").Attribute("ListItemCollectionPositionNext").Value %>/></QueryOptions>, Nothing, Nothing)
+        Site.Update(list, "3", "C3", "5", "B5")
+        client.UpdateListItems(list, <Batch><Method ID="1" Cmd="Delete"><Field Name="ID">4</Field></Method></Batch>)
+        Dim sinceToken = client.GetListItemChangesSinceToken(list, "", Nothing, Nothing, Nothing, Nothing,
+                                                             first.Element("Changes").Attribute("LastChangeToken").Value, containsC)
 
         Assert.Equal({"1=A2"}, Site.Rows(changed, "Title"))
-        Assert.Equal({"1=A2", "2=B"}, Site.Rows(all, "Title"))
-        Assert.Empty(sinceToken.Descendants(Site.Row))
-        Assert.Equal("2", sinceToken.Element("Changes").Elements("Id").Single(Function(i) i.Attribute("ChangeType").Value = "Delete").Value)
+        Assert.NotNull(changed.Descendants(Site.Row).Single().Attribute("ows_Modified"))
+        Assert.Equal({"3="}, Site.Rows(first, "Title"))
+        Assert.NotNull(first.Descendants(Site.Row).Single().Attribute("ows_Modified"))
+        Assert.Equal({"4=B", "5=B"}, Site.Rows(rest, "Title"))
+        Assert.Equal({"3=C3"}, Site.Rows(sinceToken, "Title"))
+        Assert.Equal("4", sinceToken.Element("Changes").Elements("Id").Single(Function(i) i.Attribute("ChangeType").Value = "Delete").Value)
     End Sub
 
     <Fact>
@@ -104,7 +117,7 @@ Public Class ListsTests
     Public Sub FieldHistoryListsEverySavedValueNewestFirst()
         Dim list = Site.NewList()
         Site.AddItems(list, "draft")
-        client.UpdateListItems(list, <Batch><Method ID="1" Cmd="Update"><Field Name="ID">1</Field><Field Name="Title">final</Field></Method></Batch>)
+        Site.Update(list, "1", "final")
 
         Dim versions = client.GetVersionCollection(client.GetList(list).Attribute("ID").Value, "1", "Title")
 

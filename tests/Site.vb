@@ -1,6 +1,7 @@
 ' Starts the stand-in SharePoint site once, on a free loopback port, and makes the library's clients for it.
 Friend Module Site
     Public ReadOnly Row As XName = XName.Get("row", "#RowsetSchema")
+    Public ReadOnly Rs As XNamespace = "urn:schemas-microsoft-com:rowset"
     Private ReadOnly address As String = Start()
 
     Private Function Start() As String
@@ -33,6 +34,17 @@ Friend Module Site
                                                  <%= titles.Select(Function(t, i) <Method ID=<%= i + 1 %> Cmd="New"><Field Name="Title"><%= t %></Field></Method>) %>
                                              </Batch>)
     End Function
+
+    ' Gives items new titles: Update(list, id, title, id, title, ...).
+    Public Sub Update(list As String, ParamArray idsAndTitles As String())
+        Lists().UpdateListItems(list, <Batch>
+                                          <%= Enumerable.Range(0, idsAndTitles.Length \ 2).Select(
+                                              Function(i) <Method ID=<%= i + 1 %> Cmd="Update">
+                                                              <Field Name="ID"><%= idsAndTitles(2 * i) %></Field>
+                                                              <Field Name="Title"><%= idsAndTitles(2 * i + 1) %></Field>
+                                                          </Method>) %>
+                                      </Batch>)
+    End Sub
 
     ' The rows of a <listitems> answer, as ID and the value of one field.
     Public Function Rows(listItems As XElement, field As String) As String()

@@ -20,32 +20,26 @@ Public Class ViewsTests
     <Fact>
     Public Sub ViewIsAddedChangedAndDeleted()
         Dim list = Site.NewList()
-        Dim query = <Query><Where><Eq><FieldRef Name="Title"/><Value Type="Text">open</Value></Eq></Where></Query>
+        Dim describe = Function(view As XElement) String.Join(" ", {"DisplayName", "Type", "DefaultView", "OpenApplicationExtension"}.Select(Function(a) view.Attribute(a)?.Value).
+                                                                   Concat(view.Elements().Select(Function(part) part.Name.LocalName & "=" & part.Value).OrderBy(Function(part) part)))
 
-        Dim added = client.AddView(list, "Open", <ViewFields><FieldRef Name="Title"/></ViewFields>, query, <RowLimit>5</RowLimit>, "GRID", True)
-        Dim updated = client.UpdateView(list, "Open", <View DisplayName="Open items"/>, <Query/>, <ViewFields><FieldRef Name="ID"/></ViewFields>,
-                                        <Aggregations Value="On"/>, <Formats/>, <RowLimit>10</RowLimit>)
-        Dim html = client.UpdateViewHtml(list, "Open items", Nothing, <Toolbar Type="None"/>, <ViewHeader>h</ViewHeader>, <ViewBody>b</ViewBody>,
-                                         <ViewFooter>f</ViewFooter>, <ViewEmpty>e</ViewEmpty>, <RowLimitExceeded>r</RowLimitExceeded>,
-                                         Nothing, Nothing, Nothing, Nothing, Nothing)
-        Dim html2 = client.UpdateViewHtml2(list, "Open items", <View Type="HTML"/>, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-                                           <Query>q</Query>, <ViewFields>v</ViewFields>, <Aggregations>a</Aggregations>, <Formats>s</Formats>,
-                                           <RowLimit>20</RowLimit>, "xlsx")
-        client.DeleteView(list, "Open items")
+        Dim added = client.AddView(list, "Open", <ViewFields>v0</ViewFields>, <Query>q0</Query>, <RowLimit>10</RowLimit>, "GRID", True)
+        Dim updated = client.UpdateView(list, "All Items", <View DisplayName="Everything"/>, <Query>q1</Query>, <ViewFields>v1</ViewFields>,
+                                        <Aggregations>a1</Aggregations>, <Formats>f1</Formats>, <RowLimit>11</RowLimit>)
+        Dim html = client.UpdateViewHtml(list, "Everything", <View Type="CALENDAR"/>, <Toolbar>t2</Toolbar>, <ViewHeader>h2</ViewHeader>, <ViewBody>b2</ViewBody>,
+                                         <ViewFooter>o2</ViewFooter>, <ViewEmpty>e2</ViewEmpty>, <RowLimitExceeded>x2</RowLimitExceeded>, <Query>q2</Query>,
+                                         <ViewFields>v2</ViewFields>, <Aggregations>a2</Aggregations>, <Formats>f2</Formats>, <RowLimit>12</RowLimit>)
+        Dim html2 = client.UpdateViewHtml2(list, "Everything", <View Type="GANTT"/>, <Toolbar>t3</Toolbar>, <ViewHeader>h3</ViewHeader>, <ViewBody>b3</ViewBody>,
+                                           <ViewFooter>o3</ViewFooter>, <ViewEmpty>e3</ViewEmpty>, <RowLimitExceeded>x3</RowLimitExceeded>, <Query>q3</Query>,
+                                           <ViewFields>v3</ViewFields>, <Aggregations>a3</Aggregations>, <Formats>f3</Formats>, <RowLimit>13</RowLimit>, "xlsx")
+        client.DeleteView(list, "Everything")
 
-        Assert.Equal({"Open", "GRID", "TRUE", "Title", "open", "5"},
-                     {added.Attribute("DisplayName").Value, added.Attribute("Type").Value, added.Attribute("DefaultView").Value,
-                      added.Element("ViewFields").Element("FieldRef").Attribute("Name").Value, added.Element("Query").Value, added.Element("RowLimit").Value})
-        Assert.Equal({"Open items", "", "ID", "On", "10"},
-                     {updated.Attribute("DisplayName").Value, updated.Element("Query").Value, updated.Element("ViewFields").Element("FieldRef").Attribute("Name").Value,
-                      updated.Element("Aggregations").Attribute("Value").Value, updated.Element("RowLimit").Value})
-        Assert.Null(updated.Element("Toolbar"))
-        Assert.Equal({"None", "h", "b", "f", "e", "r"},
-                     {html.Element("Toolbar").Attribute("Type").Value, html.Element("ViewHeader").Value, html.Element("ViewBody").Value,
-                      html.Element("ViewFooter").Value, html.Element("ViewEmpty").Value, html.Element("RowLimitExceeded").Value})
-        Assert.Equal({"HTML", "xlsx", "q", "v", "a", "s", "20", "h"},
-                     {html2.Attribute("Type").Value, html2.Attribute("OpenApplicationExtension").Value, html2.Element("Query").Value, html2.Element("ViewFields").Value,
-                      html2.Element("Aggregations").Value, html2.Element("Formats").Value, html2.Element("RowLimit").Value, html2.Element("ViewHeader").Value})
-        Assert.Equal({"All Items"}, client.GetViewCollection(list).Elements("View").Select(Function(v) v.Attribute("DisplayName").Value))
+        Assert.Equal("Open GRID TRUE  Query=q0 RowLimit=10 ViewFields=v0", describe(added))
+        Assert.Equal("Everything HTML   Aggregations=a1 Formats=f1 Query=q1 RowLimit=11 ViewFields=v1", describe(updated))
+        Assert.Equal("Everything CALENDAR   Aggregations=a2 Formats=f2 Query=q2 RowLimit=12 RowLimitExceeded=x2 Toolbar=t2 ViewBody=b2 ViewEmpty=e2 ViewFields=v2 ViewFooter=o2 ViewHeader=h2",
+                     describe(html))
+        Assert.Equal("Everything GANTT  xlsx Aggregations=a3 Formats=f3 Query=q3 RowLimit=13 RowLimitExceeded=x3 Toolbar=t3 ViewBody=b3 ViewEmpty=e3 ViewFields=v3 ViewFooter=o3 ViewHeader=h3",
+                     describe(html2))
+        Assert.Equal({"Open"}, client.GetViewCollection(list).Elements("View").Select(Function(v) v.Attribute("DisplayName").Value))
     End Sub
 End Class
