@@ -28,12 +28,12 @@ Friend Module Site
         Return title
     End Function
 
-    ' Adds one item a title with a New method each, and answers the batch's results.
-    Public Function AddItems(list As String, ParamArray titles As String()) As XElement
-        Return Lists().UpdateListItems(list, <Batch>
-                                                 <%= titles.Select(Function(t, i) <Method ID=<%= i + 1 %> Cmd="New"><Field Name="Title"><%= t %></Field></Method>) %>
-                                             </Batch>)
-    End Function
+    ' Adds one item a title, with a New method each.
+    Public Sub AddItems(list As String, ParamArray titles As String())
+        Lists().UpdateListItems(list, <Batch>
+                                          <%= titles.Select(Function(t, i) <Method ID=<%= i + 1 %> Cmd="New"><Field Name="Title"><%= t %></Field></Method>) %>
+                                      </Batch>)
+    End Sub
 
     ' Gives items new titles: Update(list, id, title, id, title, ...).
     Public Sub Update(list As String, ParamArray idsAndTitles As String())
