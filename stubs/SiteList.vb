@@ -268,7 +268,8 @@ Friend Class SiteList
         item.Values("Modified") = stamp
         For Each pair In values.Where(Function(p) p.Key <> "ID")
             item.Values(pair.Key) = pair.Value
-            item.History.Add(New XElement("Version", New XAttribute(XmlConvert.EncodeLocalName(pair.Key), pair.Value), New XAttribute("Modified", stamp)))
+            item.History.Add(New XElement("Version", New XAttribute(XmlConvert.EncodeLocalName(pair.Key), pair.Value),
+                                          If(pair.Key = "Modified", Nothing, New XAttribute("Modified", stamp))))
         Next
         Return item
     End Function

@@ -118,10 +118,13 @@ Public Class ListsTests
         Dim list = Site.NewList()
         Site.AddItems(list, "draft")
         Site.Update(list, "1", "final")
+        client.UpdateListItems(list, <Batch><Method ID="1" Cmd="Update"><Field Name="ID">1</Field><Field Name="Modified">2026-01-02T03:04:05Z</Field></Method></Batch>)
 
         Dim versions = client.GetVersionCollection(client.GetList(list).Attribute("ID").Value, "1", "Title")
+        Dim stamps = client.GetVersionCollection(list, "1", "Modified")
 
         Assert.Equal({"final", "draft"}, versions.Elements("Version").Select(Function(v) v.Attribute("Title").Value))
+        Assert.Equal("2026-01-02T03:04:05Z", stamps.Elements("Version").First().Attribute("Modified").Value)
     End Sub
 
     <Fact>
