@@ -13,7 +13,7 @@ Module Program
             lists.UpdateListItems(args(0), New XElement("Batch",
                 args.Skip(1).Select(Function(title, index) New XElement("Method", New XAttribute("ID", index + 1), New XAttribute("Cmd", "New"),
                                                                         New XElement("Field", New XAttribute("Name", "Title"), title)))))
-            Dim items = lists.GetListItems(args(0), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+            Dim items = lists.GetListItems(args(0), Nothing, Nothing, Nothing, CStr(args.Length - 1), Nothing, Nothing)
             For Each row In items.Descendants(XName.Get("row", "#RowsetSchema"))
                 Console.WriteLine(row.Attribute("ows_ID").Value & vbTab & row.Attribute("ows_Title").Value)
             Next
